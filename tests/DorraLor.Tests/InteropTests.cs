@@ -4,7 +4,6 @@ using System.Reflection;
 using System.Runtime.InteropServices;
 using System.Windows.Forms;
 using AxDorraLor;
-using DorraLor;
 using Xunit;
 
 namespace DorraLor.Tests
