@@ -17,13 +17,13 @@ namespace DorraLor.Tests
         [InlineData(typeof(cImageListsClass))]
         public void EveryMemberIsReachedThroughAnInterfaceWithTheSameDispId(Type coclass)
         {
-            var maps = coclass.GetInterfaces().Select(coclass.GetInterfaceMap).ToList();
+            var pairs = coclass.GetInterfaces().Select(coclass.GetInterfaceMap)
+                .SelectMany(map => map.TargetMethods.Select((target, i) => new { target, slot = map.InterfaceMethods[i] })).ToList();
             var declared = coclass.GetMethods(BindingFlags.Public | BindingFlags.Instance | BindingFlags.DeclaredOnly);
             Assert.NotEmpty(declared);
             foreach (var method in declared)
             {
-                var reached = maps.SelectMany(map => map.TargetMethods.Select((target, i) => new { target, slot = map.InterfaceMethods[i] }))
-                    .Where(pair => pair.target == method).Select(pair => pair.slot).ToList();
+                var reached = pairs.Where(pair => pair.target == method).Select(pair => pair.slot).ToList();
                 Assert.True(reached.Count > 0, coclass.Name + "." + method.Name + " is reached through none of its interfaces");
                 var classId = method.GetCustomAttribute<DispIdAttribute>();
                 foreach (var slot in reached)
