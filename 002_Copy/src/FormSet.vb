@@ -12,7 +12,7 @@ Public Class FormSet
         Me.Close()
     End Sub
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeSet.AfterSelect
+    Private Sub TreeSet_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeSet.AfterSelect
 
     End Sub
 End Class
